@@ -1,0 +1,56 @@
+Partial Class falsh
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 最大值ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 最小值ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 自定ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 高反差保留ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 嵌入水印ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 读取水印ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tiao1 As System.Windows.Forms.TrackBar
+    Friend WithEvents tiao2 As System.Windows.Forms.TrackBar
+    Friend WithEvents tiao3 As System.Windows.Forms.TrackBar
+    Friend WithEvents Tex1 As System.Windows.Forms.TextBox
+    Friend WithEvents Tex2 As System.Windows.Forms.TextBox
+    Friend WithEvents Tex3 As System.Windows.Forms.TextBox
+    Friend WithEvents ContextMenuStrip2 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator84 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator85 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator86 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator87 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator88 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem18 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator89 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator90 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator91 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator92 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator93 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 拷贝图层样式ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 粘贴图层样式ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents duoxuan1 As System.Windows.Forms.CheckBox
+    Friend WithEvents duoxuan2 As System.Windows.Forms.CheckBox
+    Friend WithEvents 测试ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 上一题ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 下一题ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents liangdu1 As System.Windows.Forms.TrackBar
+    Friend WithEvents liangdu2 As System.Windows.Forms.TrackBar
+    Friend WithEvents Texld1 As System.Windows.Forms.TextBox
+    Friend WithEvents Texld2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,63 @@
+Partial Class falsh
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 首选参数SToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 自定义工具面板ZToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 字体映射GToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 快捷键KToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 视图VToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 转到GToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 放大IToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 缩小OToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 缩放比率MToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 预览模式PToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 工作区WToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 标尺RToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 网格DToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 辅助线EToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 贴紧SToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 隐藏边缘ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 显示形状提示AToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 显示TAB键顺序EToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator16 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator17 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator18 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 插入IToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 新建元件NToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 时间轴TToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 时间轴EToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 场景ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator19 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 图层LToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 图层文件夹AToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 运动引导层MToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator21 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 帧FToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 关键帧KToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 空白关键帧ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator22 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 创建补间动画ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator20 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 修改MToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 文档DToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 转化为元件CToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 分离KToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator23 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 位图BToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 元件SToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 形状PToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 合并对象ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator24 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 时间轴MToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 时间轴特效EToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 变形TToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 排列AToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 对齐NToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 组合GToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 取消组合UToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator25 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator26 As System.Windows.Forms.ToolStripSeparator
+
+End Class

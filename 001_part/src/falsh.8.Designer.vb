@@ -1,0 +1,64 @@
+Partial Class falsh
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 抽出XToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 液化LToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 图案生成器PToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 消失点VToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator82 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 像素化ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 扭曲ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 杂色ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 模糊ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 渲染ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 画笔描边ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 素描ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 纹理ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 艺术效果ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 视频ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 锐化ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 风格化ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 其他ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator83 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents DigimarcToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 彩块化ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 彩色半调ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 晶格化ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 点状化ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 碎片ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 铜板雕刻ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 马赛克ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 切变ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 扩散亮光ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 挤压ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 旋转扭曲ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 极坐标ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 水波ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 波浪ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 波纹ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 海洋波纹ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 玻璃ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 球面化ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 置换ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 镜头校正ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 中间值ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 减少杂色ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 去斑ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 添加杂色ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 蒙尘与划痕ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 动感模糊ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 平均ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 形状模糊ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 径向模糊ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 方框模糊ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 模糊ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 特殊模糊ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 表面模糊ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 进一步模糊ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 镜头模糊ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 高斯模糊ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 云彩ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 光照效果ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 分层云彩ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+
+End Class
