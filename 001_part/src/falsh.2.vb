@@ -3,7 +3,7 @@ Partial Public Class falsh
     Inherits System.Windows.Forms.Form
 
     'Windows 窗体设计器所必需的
-    Dim _controlAdapter As New OleDbDataAdapter("select * from 控件", AppContext.SessionData.BankConnection)
+    Dim _controlAdapter As New OleDbDataAdapter("select * from 控件", Session.GlobalState.BankConnection)
     Public Position As Integer = 0
     Public ImageCount As Integer = 0
     Public guanbi As Boolean = False

@@ -1,5 +1,6 @@
 ' Stand-in for the program's servers, which can't be had: hosts on this machine the update
-' service zxsjcx of 在线升级 (serving the files of a folder). Not the real servers' code.
+' service zxsjcx of 在线升级 (serving the files of a folder) and the exam services of
+' 学业水平考试模拟 (ExamServices.vb). Not the real servers' code.
 ' Start: mono Server.exe <folder to serve> [base address, default http://127.0.0.1:8731/]
 Imports System.ServiceModel.Channels
 
@@ -9,6 +10,8 @@ Public Module Program
         Dim hosts As New List(Of ServiceHost)
         UpdateService.Folder = folder
         hosts.Add(Host(GetType(UpdateService), GetType(zxsjcx), baseAddress & "zxsjcx"))
+        hosts.Add(Host(GetType(SignInService), GetType(ISignIn), baseAddress & "Service3"))
+        hosts.Add(Host(GetType(DataService), GetType(IData), baseAddress & "Service2"))
         Return hosts
     End Function
 

@@ -35,7 +35,7 @@ Module GlobalState
     Public DefaultPin As String = "123"
     Public ScoreTotal As Integer = 0
     Public ParseFormOpen As Boolean = False
-    Public ActiveParseForm As 学业水平考试模拟.jiexi
+    Public ActiveParseForm As New 学业水平考试模拟.jiexi
     Public UserConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & AppDirectory & "/tmlj.wb"
     Public UserConnection As New OleDb.OleDbConnection(UserConnectionString)
 
