@@ -11,9 +11,6 @@ Public Class UpdaterTests
     Public Sub New()
         Directory.CreateDirectory(Path.Combine(served, "sub"))
         If Directory.Exists(update) Then Directory.Delete(update, True)
-        For Each f In {"a.txt", "b.txt", Path.Combine("sub", "c.txt")}
-            File.Delete(Path.Combine(install, f))
-        Next
         hosts = Server.Program.Start(served)
     End Sub
 
@@ -22,6 +19,12 @@ Public Class UpdaterTests
             h.Close()
         Next
         Directory.Delete(served, True)
+        ' The updater works on the folder of the running program, here the test host's.
+        If Directory.Exists(update) Then Directory.Delete(update, True)
+        If Directory.Exists(Path.Combine(install, "sub")) Then Directory.Delete(Path.Combine(install, "sub"), True)
+        For Each f In {"a.txt", "b.txt"}
+            File.Delete(Path.Combine(install, f))
+        Next
     End Sub
 
     Private Sub Serve(ParamArray lines As String())
