@@ -7,11 +7,17 @@ Imports System.ServiceModel
 ''' </summary>
 Public Module ExamClient
     Public ReadOnly Messages As New List(Of String)
-    Private hosts As List(Of ServiceHost)
+    ''' <summary>What to do when a window of a type opens modally; run from the message loop.</summary>
+    Public ReadOnly WhenShown As New Dictionary(Of Type, Action(Of Form))
+    ''' <summary>The main window, made once: a second one would close the first login window, which ends the program.</summary>
+    Public Main As 学业水平考试模拟.Form8
+    Public Login As 学业水平考试模拟.shouye
+    ''' <summary>The lab server the program connects to (fuwuqi.wb), played by the test.</summary>
+    Public Lab As Net.Sockets.TcpListener
     Private closer As Timer
 
     Public Sub Start()
-        If hosts Is Nothing Then
+        If Main Is Nothing Then
             Dim folder = Path.Combine(Path.GetTempPath(), "exam-" & Guid.NewGuid().ToString("N"))
             Directory.CreateDirectory(folder)
             Dim built = AppDomain.CurrentDomain.BaseDirectory
@@ -25,13 +31,22 @@ Public Module ExamClient
                 Next
             Next
             Environment.CurrentDirectory = folder
+            Lab = New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+            Lab.Start()
+            File.WriteAllText(Path.Combine(folder, "fuwuqi.wb"), "127.0.0.1," & CType(Lab.LocalEndpoint, Net.IPEndPoint).Port & ",1")
         End If
-        If hosts Is Nothing OrElse hosts(0).State <> CommunicationState.Opened Then hosts = Server.Program.Start(Path.GetTempPath())
+        StandIn.Open(Path.GetTempPath())
         Messages.Clear()
         If closer Is Nothing Then
             closer = New Timer With {.Interval = 50}
             AddHandler closer.Tick, AddressOf AnswerMessageBoxes
             closer.Start()
+        End If
+        WhenShown.Clear()
+        If Main Is Nothing Then
+            Main = New 学业水平考试模拟.Form8()
+            Main.Show()
+            Login = OpenForm(Of 学业水平考试模拟.shouye)()
         End If
     End Sub
 
@@ -42,6 +57,10 @@ Public Module ExamClient
                     Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(f)))
                 Messages.Add(String.Join("|", texts.Where(Function(s) Not String.IsNullOrEmpty(s))))
                 f.DialogResult = DialogResult.OK
+            ElseIf f.Visible AndAlso f.Modal AndAlso WhenShown.ContainsKey(f.GetType()) Then
+                Dim act = WhenShown(f.GetType())
+                WhenShown.Remove(f.GetType())
+                act(f)
             End If
         Next
     End Sub
@@ -55,6 +74,21 @@ Public Module ExamClient
         Loop
         Return condition()
     End Function
+
+    ''' <summary>Logs in as guest, as the login window does, unless that was done.</summary>
+    Public Sub LogInAsGuest()
+        If Not Login.Visible Then Return
+        Login.TextBox1.Text = "guest"
+        Login.TextBox2.Text = "x"
+        Login.TextBox3.Text = Field(Login, "验证码")
+        Click(Login.Label2)
+    End Sub
+
+    ''' <summary>Picks the built-in paper in the main window's list.</summary>
+    Public Sub PickBuiltInPaper()
+        Main.ListView1.Items(0).Selected = True
+        Click(Main.ListView1)
+    End Sub
 
     ''' <summary>Clicks a control as the user would: its Click event through OnClick.</summary>
     Public Sub Click(control As Control)
@@ -72,4 +106,21 @@ Public Module ExamClient
         Return Application.OpenForms.OfType(Of T)().LastOrDefault(Function(f) f.Visible)
     End Function
 
+End Module
+
+''' <summary>The servers' stand-in (stubs/Server), hosted in the test process for the whole run.</summary>
+Public Module StandIn
+    Private hosts As List(Of ServiceHost)
+
+    Public Sub Open(servedFolder As String)
+        If hosts Is Nothing Then hosts = Server.Program.Start(servedFolder)
+        Server.UpdateService.Folder = servedFolder
+    End Sub
+
+    Public Sub Close()
+        For Each h In hosts
+            h.Close()
+        Next
+        hosts = Nothing
+    End Sub
 End Module

@@ -3,9 +3,9 @@ Public Class LoginTests
     <Fact>
     Public Sub LoginWindowShowsNoticeAndRefusesWrongCaptchaAndAccounts()
         ExamClient.Start()
-        Dim main As New 学业水平考试模拟.Form8()
-        main.Show()
-        Dim login = ExamClient.OpenForm(Of 学业水平考试模拟.shouye)()
+        Dim main = ExamClient.Main
+        Dim login = ExamClient.Login
+        login.Visible = True
         Assert.True(ExamClient.WaitFor(Function() login.Label5.Text.StartsWith("服务器通知：")))
         Assert.Equal("服务器通知：2026年12月14日更新", login.Label5.Text)
 

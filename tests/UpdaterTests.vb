@@ -6,18 +6,15 @@ Public Class UpdaterTests
     ReadOnly served As String = Path.Combine(Path.GetTempPath(), "served-" & Guid.NewGuid().ToString("N"))
     ReadOnly install As String = Application.StartupPath
     ReadOnly update As String = Path.Combine(Application.StartupPath, "update")
-    Dim hosts As List(Of ServiceHost)
 
     Public Sub New()
         Directory.CreateDirectory(Path.Combine(served, "sub"))
         If Directory.Exists(update) Then Directory.Delete(update, True)
-        hosts = Server.Program.Start(served)
+        StandIn.Open(served)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each h In hosts
-            h.Close()
-        Next
+        StandIn.Open(served)
         Directory.Delete(served, True)
         ' The updater works on the folder of the running program, here the test host's.
         If Directory.Exists(update) Then Directory.Delete(update, True)
@@ -90,9 +87,7 @@ Public Class UpdaterTests
         Assert.Equal("抱歉，服务器数据已被破坏，已经停止升级，请改日再试。", f.Label1.Text)
         f.Close()
 
-        For Each h In hosts
-            h.Close()
-        Next
+        StandIn.Close()
         Directory.Delete(update, True)
         f = RunUpdater("抱歉", "连接")
         Assert.StartsWith("连接服务器出错", f.Label1.Text)
