@@ -12,8 +12,8 @@ Public Module ExamClient
     ''' <summary>The main window, made once: a second one would close the first login window, which ends the program.</summary>
     Public Main As 学业水平考试模拟.Form8
     Public Login As 学业水平考试模拟.shouye
-    ''' <summary>The lab server the program connects to (fuwuqi.wb), played by the test.</summary>
-    Public Lab As Net.Sockets.TcpListener
+    ''' <summary>The lab server the program connects to (fuwuqi.wb): the stand-in of stubs/LabServer.</summary>
+    Public Lab As LabServer.Lab
     Private closer As Timer
 
     Public Sub Start()
@@ -31,9 +31,8 @@ Public Module ExamClient
                 Next
             Next
             Environment.CurrentDirectory = folder
-            Lab = New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-            Lab.Start()
-            File.WriteAllText(Path.Combine(folder, "fuwuqi.wb"), "127.0.0.1," & CType(Lab.LocalEndpoint, Net.IPEndPoint).Port & ",1")
+            Lab = New LabServer.Lab("127.0.0.1", 0)
+            File.WriteAllText(Path.Combine(folder, "fuwuqi.wb"), "127.0.0.1," & Lab.Port & ",1")
         End If
         StandIn.Open(Path.GetTempPath())
         Messages.Clear()
@@ -124,3 +123,13 @@ Public Module StandIn
         hosts = Nothing
     End Sub
 End Module
+
+''' <summary>
+''' Tests of 学业水平考试模拟 start it in their constructor: Mono may run the program's module
+''' initialisers (which fix its working folder) as soon as a test method that names them is compiled.
+''' </summary>
+Public MustInherit Class ExamTest
+    Protected Sub New()
+        ExamClient.Start()
+    End Sub
+End Class

@@ -1,6 +1,7 @@
 Imports Session
 
 Public Class ExamWindowTests
+    Inherits ExamTest
 
     Private Function Row(n As Integer) As DataRow
         Return GlobalState.ExamDataSet.Tables(GlobalState.AnswerGrid(0, n)).Rows(GlobalState.AnswerGrid(1, n))
@@ -17,7 +18,6 @@ Public Class ExamWindowTests
 
     <Fact>
     Public Sub StudyModeScoresAnswersListsThemAndEndsWithTheTotal()
-        ExamClient.Start()
         ExamClient.LogInAsGuest()
         ExamClient.PickBuiltInPaper()
         ExamClient.Click(ExamClient.Main.PictureBox1)
@@ -57,7 +57,6 @@ Public Class ExamWindowTests
 
     <Fact>
     Public Sub ExamModeEndsOnTheResultWindowThenShowsJudgements()
-        ExamClient.Start()
         ExamClient.LogInAsGuest()
         ExamClient.PickBuiltInPaper()
         ExamClient.Click(ExamClient.Main.PictureBox2)

@@ -1,8 +1,8 @@
 Public Class LoginTests
+    Inherits ExamTest
 
     <Fact>
     Public Sub LoginWindowShowsNoticeAndRefusesWrongCaptchaAndAccounts()
-        ExamClient.Start()
         Dim main = ExamClient.Main
         Dim login = ExamClient.Login
         login.Visible = True

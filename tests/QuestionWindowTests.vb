@@ -1,10 +1,10 @@
 Imports Session
 
 Public Class QuestionWindowTests
+    Inherits ExamTest
 
     ''' <summary>Opens question n of the built-in paper from the exam window in study mode.</summary>
     Private Function OpenQuestion(n As Integer) As 学业水平考试模拟.Form1
-        ExamClient.Start()
         ExamClient.LogInAsGuest()
         ExamClient.PickBuiltInPaper()
         ExamClient.Click(ExamClient.Main.PictureBox1)

@@ -13,6 +13,8 @@ Public Class RalnoriaTests
         fileMenu.ShowDropDown()
         Application.DoEvents()
         Assert.True(fileMenu.DropDown.Visible)
+        fileMenu.HideDropDown()
+        Application.DoEvents()
         Assert.True(w.dianji.ContextMenuStrip.Items.Count > 20)
         w.Close()
     End Sub

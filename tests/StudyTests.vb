@@ -1,6 +1,7 @@
 Imports Session
 
 Public Class StudyTests
+    Inherits ExamTest
 
     Private Function Row(n As Integer) As DataRow
         Return GlobalState.ExamDataSet.Tables(GlobalState.AnswerGrid(0, n)).Rows(GlobalState.AnswerGrid(1, n))
@@ -8,7 +9,6 @@ Public Class StudyTests
 
     <Fact>
     Public Sub BuiltInPaperLoadsWithReadableTextsAndShuffledOptions()
-        ExamClient.Start()
         ExamClient.LogInAsGuest()
         ExamClient.PickBuiltInPaper()
         ExamClient.Main.初始化题目()
@@ -27,7 +27,6 @@ Public Class StudyTests
 
     <Fact>
     Public Sub BankFromTikuNeedsALicenceAndNoPaperNeedsAChoice()
-        ExamClient.Start()
         ExamClient.LogInAsGuest()
         Dim fresh As New 学业水平考试模拟.Form8()
         ExamClient.Click(fresh.PictureBox1)
