@@ -48,6 +48,13 @@ Public Class ExamWindowTests
         Dim judge = SheetRows(sheet, "信息技术基础-判断题").Single()
         Assert.Equal({"0", "已做", "True"}, {CStr(judge.Cells("得分").Value), CStr(judge.Cells("状态").Value), CStr(judge.Cells("标记").Value)})
         Assert.Equal("未做", SheetRows(sheet, "信息技术基础-分析题").First().Cells("状态").Value)
+        SheetRows(sheet, "信息技术基础-判断题")
+        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(sheet.DataGridView1, {New DataGridViewCellEventArgs(5, 0)})
+        Assert.Equal(1, exam.tihao)
+        Assert.True(sheet.IsDisposed)
+
+        exam.Button3.PerformClick()
+        sheet = ExamClient.OpenForm(Of 学业水平考试模拟.Form4)()
 
         sheet.Button1.PerformClick()
         Assert.Contains("您本次的得分为2分", ExamClient.Messages.Last())
