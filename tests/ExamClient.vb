@@ -89,6 +89,19 @@ Public Module ExamClient
         Click(Main.ListView1)
     End Sub
 
+    ''' <summary>Logs in as guest, picks the built-in paper and opens it in study mode (学习).</summary>
+    Public Function StartStudy() As 学业水平考试模拟.Form1
+        LogInAsGuest()
+        PickBuiltInPaper()
+        Click(Main.PictureBox1)
+        Return OpenForm(Of 学业水平考试模拟.Form1)()
+    End Function
+
+    ''' <summary>The ExamDataSet row of question n: AnswerGrid row 0 is the table, row 1 the row.</summary>
+    Public Function Row(n As Integer) As DataRow
+        Return Session.GlobalState.ExamDataSet.Tables(Session.GlobalState.AnswerGrid(0, n)).Rows(Session.GlobalState.AnswerGrid(1, n))
+    End Function
+
     ''' <summary>Clicks a control as the user would: its Click event through OnClick.</summary>
     Public Sub Click(control As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})

@@ -3,10 +3,6 @@ Imports Session
 Public Class ExamWindowTests
     Inherits ExamTest
 
-    Private Function Row(n As Integer) As DataRow
-        Return GlobalState.ExamDataSet.Tables(GlobalState.AnswerGrid(0, n)).Rows(GlobalState.AnswerGrid(1, n))
-    End Function
-
     Private Function Options(exam As 学业水平考试模拟.Form1) As RadioButton()
         Return {exam.RadioButton1, exam.RadioButton2, exam.RadioButton3, exam.RadioButton4}
     End Function
@@ -18,13 +14,10 @@ Public Class ExamWindowTests
 
     <Fact>
     Public Sub StudyModeScoresAnswersListsThemAndEndsWithTheTotal()
-        ExamClient.LogInAsGuest()
-        ExamClient.PickBuiltInPaper()
-        ExamClient.Click(ExamClient.Main.PictureBox1)
-        Dim exam = ExamClient.OpenForm(Of 学业水平考试模拟.Form1)()
+        Dim exam = ExamClient.StartStudy()
         Assert.Same(exam, GlobalState.LoginWindow)
         Assert.Equal("计算机中存储数据的最小单位是（  ）。", exam.Label2.Text)
-        Options(exam)(Val(Row(0)("答案"))).Checked = True
+        Options(exam)(Val(ExamClient.Row(0)("答案"))).Checked = True
         Assert.Equal(2, GlobalState.AnswerGrid(3, 0))
         Assert.Equal("回答正确，得2分", exam.Label3.Text)
 
@@ -35,10 +28,10 @@ Public Class ExamWindowTests
         Assert.Equal(0, GlobalState.AnswerGrid(3, 1))
         Assert.Equal("回答错误，得0分", exam.Label3.Text)
         ExamClient.Click(exam.CheckBox1)
-        Assert.True(Row(1)("标记"))
+        Assert.True(ExamClient.Row(1)("标记"))
         exam.Button1.PerformClick()
         Assert.Equal(0, exam.tihao)
-        Assert.True(Options(exam)(Val(Row(0)("答案"))).Checked)
+        Assert.True(Options(exam)(Val(ExamClient.Row(0)("答案"))).Checked)
         Assert.True(ExamClient.WaitFor(Function() exam.shijian >= 1, 5))
 
         exam.Button3.PerformClick()
@@ -71,7 +64,7 @@ Public Class ExamWindowTests
         entry.Button1.PerformClick()
         Dim exam = ExamClient.OpenForm(Of 学业水平考试模拟.Form1)()
         Assert.False(entry.Visible)
-        Options(exam)(Val(Row(0)("答案"))).Checked = True
+        Options(exam)(Val(ExamClient.Row(0)("答案"))).Checked = True
         Assert.Equal("", exam.Label3.Text)
 
         exam.Button3.PerformClick()

@@ -5,10 +5,7 @@ Public Class ExplanationTests
 
     <Fact>
     Public Sub ExplanationOpensForTheQuestionAndSavesAPageAsAnArchive()
-        ExamClient.LogInAsGuest()
-        ExamClient.PickBuiltInPaper()
-        ExamClient.Click(ExamClient.Main.PictureBox1)
-        Dim exam = ExamClient.OpenForm(Of 学业水平考试模拟.Form1)()
+        Dim exam = ExamClient.StartStudy()
         exam.Button4.PerformClick()
         Dim explanation = ExamClient.OpenForm(Of 学业水平考试模拟.jiexi)()
         Assert.Same(explanation, GlobalState.ActiveParseForm)

@@ -5,10 +5,7 @@ Public Class QuestionWindowTests
 
     ''' <summary>Opens question n of the built-in paper from the exam window in study mode.</summary>
     Private Function OpenQuestion(n As Integer) As 学业水平考试模拟.Form1
-        ExamClient.LogInAsGuest()
-        ExamClient.PickBuiltInPaper()
-        ExamClient.Click(ExamClient.Main.PictureBox1)
-        Dim exam = ExamClient.OpenForm(Of 学业水平考试模拟.Form1)()
+        Dim exam = ExamClient.StartStudy()
         exam.zairushiti(n)
         Return exam
     End Function
