@@ -17,6 +17,14 @@ Public Module ExamClient
     Private closer As Timer
 
     Public Sub Start()
+        StandIn.Open(Path.GetTempPath())
+        Messages.Clear()
+        WhenShown.Clear()
+        If closer Is Nothing Then
+            closer = New Timer With {.Interval = 50}
+            AddHandler closer.Tick, AddressOf AnswerMessageBoxes
+            closer.Start()
+        End If
         If Main Is Nothing Then
             Dim folder = Path.Combine(Path.GetTempPath(), "exam-" & Guid.NewGuid().ToString("N"))
             Directory.CreateDirectory(folder)
@@ -33,16 +41,6 @@ Public Module ExamClient
             Environment.CurrentDirectory = folder
             Lab = New LabServer.Lab("127.0.0.1", 0)
             File.WriteAllText(Path.Combine(folder, "fuwuqi.wb"), "127.0.0.1," & Lab.Port & ",1")
-        End If
-        StandIn.Open(Path.GetTempPath())
-        Messages.Clear()
-        If closer Is Nothing Then
-            closer = New Timer With {.Interval = 50}
-            AddHandler closer.Tick, AddressOf AnswerMessageBoxes
-            closer.Start()
-        End If
-        WhenShown.Clear()
-        If Main Is Nothing Then
             Main = New 学业水平考试模拟.Form8()
             Main.Show()
             Login = OpenForm(Of 学业水平考试模拟.shouye)()

@@ -1,5 +1,3 @@
-Imports System.ServiceModel
-
 Public Class UpdaterTests
     Implements IDisposable
 

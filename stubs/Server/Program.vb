@@ -27,8 +27,9 @@ Public Module Program
     End Function
 
     Sub Main(args As String())
-        Start(If(args.Length > 0, args(0), "."), If(args.Length > 1, args(1), "http://127.0.0.1:8731/"))
-        Console.WriteLine("serving " & Path.GetFullPath(If(args.Length > 0, args(0), ".")))
+        Dim folder = If(args.Length > 0, args(0), ".")
+        If args.Length > 1 Then Start(folder, args(1)) Else Start(folder)
+        Console.WriteLine("serving " & Path.GetFullPath(folder))
         Threading.Thread.Sleep(Threading.Timeout.Infinite)
     End Sub
 
