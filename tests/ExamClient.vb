@@ -26,26 +26,31 @@ Public Module ExamClient
             closer.Start()
         End If
         If Main Is Nothing Then
-            Dim folder = Path.Combine(Path.GetTempPath(), "exam-" & Guid.NewGuid().ToString("N"))
-            Directory.CreateDirectory(folder)
-            Dim built = AppDomain.CurrentDomain.BaseDirectory
-            For Each f In {"da.wb", "tmlj.wb"}
-                File.Copy(Path.Combine(built, f), Path.Combine(folder, f))
-            Next
-            For Each d In {"pz", "tiku"}
-                Directory.CreateDirectory(Path.Combine(folder, d))
-                For Each f In Directory.GetFiles(Path.Combine(built, d))
-                    File.Copy(f, Path.Combine(folder, d, Path.GetFileName(f)))
-                Next
-            Next
-            Environment.CurrentDirectory = folder
             Lab = New LabServer.Lab("127.0.0.1", 0)
-            File.WriteAllText(Path.Combine(folder, "fuwuqi.wb"), "127.0.0.1," & Lab.Port & ",1")
+            Environment.CurrentDirectory = DataFolder(Lab)
             Main = New 学业水平考试模拟.Form8()
             Main.Show()
             Login = OpenForm(Of 学业水平考试模拟.shouye)()
         End If
     End Sub
+
+    ''' <summary>A new working folder holding the program's data, with a fuwuqi.wb that points at the lab server.</summary>
+    Public Function DataFolder(lab As LabServer.Lab) As String
+        Dim folder = Path.Combine(Path.GetTempPath(), "exam-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Dim built = AppDomain.CurrentDomain.BaseDirectory
+        For Each f In {"da.wb", "tmlj.wb"}
+            File.Copy(Path.Combine(built, f), Path.Combine(folder, f))
+        Next
+        For Each d In {"pz", "tiku"}
+            Directory.CreateDirectory(Path.Combine(folder, d))
+            For Each f In Directory.GetFiles(Path.Combine(built, d))
+                File.Copy(f, Path.Combine(folder, d, Path.GetFileName(f)))
+            Next
+        Next
+        File.WriteAllText(Path.Combine(folder, "fuwuqi.wb"), "127.0.0.1," & lab.Port & ",1")
+        Return folder
+    End Function
 
     Private Sub AnswerMessageBoxes(sender As Object, e As EventArgs)
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()

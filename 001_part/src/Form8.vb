@@ -403,6 +403,7 @@ Public Class Form8
         Next
         Array.Sort(s)
         Dim 行号 As String = ""
+        Me.Invoke(New MethodInvoker(Sub()
         For i = 0 To s.Length - 1
             行号 = Mid(s(i), 1, 2)
             If Mid(GlobalState.ClassName, 1, 2) = 行号 Or 行号 = "必修" Then
@@ -425,6 +426,7 @@ Public Class Form8
             End If
 
         Next
+        End Sub))
         t.Abort()
         t = New Threading.Thread(AddressOf 载入图表)
         载入类型 = 3

@@ -18,6 +18,8 @@ Public Class 屏幕
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Label2.Text = "......" + CStr(强制失败秒) + "......"
         If 强制失败秒 = 0 Then
+            ' This window closes first: Mono does not close another window while a modal one is shown.
+            Me.Close()
             Select Case 类别
                 Case 1
                     Session.GlobalState.HomeWindow.Close()
@@ -28,7 +30,6 @@ Public Class 屏幕
                 Case 3
                     Me.Close()
             End Select
-            Me.Close()
         End If
         强制失败秒 = 强制失败秒 - 1
 

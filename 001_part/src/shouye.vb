@@ -186,7 +186,8 @@ Public Class shouye
         Try
             Do
                 Dim c1 As Byte() = New Byte(1024) {}
-                slianjie.Receive(c1)
+                ' A connection the lab server ended reads 0 bytes here, where Windows reports the reset.
+                If slianjie.Receive(c1) = 0 Then Throw New SocketException(10054)
                 Dim 收到的信息 As String = Encoding.Unicode.GetString(c1)
                 Dim str As String = Mid(收到的信息, 1, 1)
                 If str = "1" Then
@@ -221,9 +222,11 @@ Public Class shouye
                     Session.GlobalState.ResultWindow.数据服务器.Start()
                     Session.GlobalState.LoginStatus = "已登陆"
                     Session.GlobalState.SessionId = TextBox2.Text
+                    Me.Invoke(New MethodInvoker(Sub()
                     Session.GlobalState.ResultWindow.WindowState = FormWindowState.Maximized
                     Session.GlobalState.ResultWindow.Visible = True
                     Me.Visible() = False
+                    End Sub))
                     机房服务开启 = True
                 ElseIf str = "5" Then
 

@@ -56,6 +56,11 @@ Public Class Lab
     Public Sub Send(message As String)
         client.Send(Encoding.Unicode.GetBytes(message))
     End Sub
+
+    ''' <summary>Ends the connection, as a lab server that is stopped does.</summary>
+    Public Sub Disconnect()
+        client.Shutdown(SocketShutdown.Both)
+    End Sub
 End Class
 
 Public Module Program
