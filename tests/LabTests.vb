@@ -60,6 +60,8 @@ Public Class LabTests
         Using program = Process.Start(start)
             Try
                 Assert.True(ExamClient.WaitFor(Function() lab.Received.Contains("9"), 60))
+                ' Messages have no framing: a second for the program to read the answer to its 9 alone.
+                Threading.Thread.Sleep(1000)
                 labDoes()
                 Return program.WaitForExit(21000)
             Finally
