@@ -43,7 +43,7 @@ Public Class ExamResultForm
         授权新 = 测试.ceshi(Now.Day & "%" & Now.Year & "%" & Now.Month, 账号)
         ' A failed check marks the upload as finished so closing does not prompt, and clears 授权新
         ' so 载入成绩 returns at once.
-        If 授权 <> 授权新 Then Me.Invoke(改变状态委托, "", "", "验证未通过。您将不能使用网络功能") : 是否已上传完成成绩 = True : 授权新 = "" : Exit Sub
+        If 授权 <> 授权新 Then Me.Invoke(改变状态委托, "", "", "验证未通过。您将不能使用网络功能") : 是否已上传完成成绩 = True : 授权新 = "" : 测试.Close() : Exit Sub
         Me.Invoke(改变状态委托, "", "", "正在保存成绩到本地")
 
         Dim 删除 As String = "insert into 套题(用户名,套题,得分,长度,时间)values(?,?,?,?,?)"
@@ -89,8 +89,10 @@ Public Class ExamResultForm
             End If
         Next
         ' This exits before the labels get sf and sx, which are only passed in the loop below, and
-        ' leaves the upload flag False.
-        If Session.GlobalState.ScoreTotal <> 1 Then Me.Invoke(改变状态委托, "", "", "该版本没有成绩上传功能") : Exit Sub
+        ' sets the upload flag so closing does not prompt.
+        If Session.GlobalState.ScoreTotal <> 1 Then Me.Invoke(改变状态委托, "", "", "该版本没有成绩上传功能") : 是否已上传完成成绩 = True : 测试.Close() : Exit Sub
+        ' From here a failing call jumps to 传题出错, which reports that the upload did not finish.
+        On Error GoTo 传题出错
         记录L = 0
         ' A nonzero result from 记录试题 steps back one, so the same question is sent again until it
         ' returns 0.
@@ -100,14 +102,26 @@ Public Class ExamResultForm
             If zz <> 0 Then Me.Invoke(改变状态委托, "", "", "成绩没有上传成功!") : 记录L = 记录L - 1
             记录L = 记录L + 1
         Loop
+        测试.Close()
         是否已上传完成成绩 = True
         Me.Invoke(改变状态委托, "", "", "成绩已全部上传成功!")
+        Exit Sub
+传题出错:
+        测试.Abort()
+        Resume 传题失败
+传题失败:
+        On Error Resume Next
+        Me.Invoke(改变状态委托, "", "", "成绩上传失败!")
 
     End Sub
     Private Sub ExamResultForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If 是否已上传完成成绩 = False Then
             If MsgBox("您所做的题目还没有全部上传到服务器，继续关闭会导致数据中断，您确定退出吗？", MsgBoxStyle.OkCancel, "数据传输尚未完成") = MsgBoxResult.Cancel Then e.Cancel = True
         End If
+    End Sub
+
+    Private Sub ExamResultForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ceshi.Abort()
     End Sub
 
     ''' <summary>
@@ -194,7 +208,9 @@ sss:
         Next
 
 
+        Exit Sub
 errorA:
+        MsgBox("成绩载入失败，请稍后再试。")
     End Sub
 
     Private Sub Label6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label6.Click
