@@ -23,7 +23,12 @@ Public Class Form6
             Dim Response As WebResponse
             Dim Request As WebRequest = WebRequest.Create("http://www.evrafen.example/guanggao.jpg")
             Response = Request.GetResponse()
-            Dim Image As Bitmap = New Bitmap(Response.GetResponseStream)
+            Dim Image As Bitmap
+            Using Response
+                Using Source As New Bitmap(Response.GetResponseStream)
+                    Image = New Bitmap(Source)
+                End Using
+            End Using
             Session.GlobalState.LoginWindow.PictureBox2.Image = Image
             Dim tmp As String
             tmp = WebBrowser1.Document.All(0).InnerText
