@@ -111,15 +111,16 @@ Public Class Form8
     End Sub
     Sub 载入图表()
         Me.Invoke(zhuantai, "连接数据服务器")
+        Dim Service As ServiceReference2.Service1Client = Nothing
         Try
             Select Case 载入类型
                 Case 0
-                    Dim Service As New ServiceReference2.Service1Client
+                    Service = New ServiceReference2.Service1Client
                     Me.Invoke(zhuantai, "正在载入系统信息")
                     st = Service.系统设置(0)
                     Me.Invoke(图表调用, 0)
                 Case 1
-                    Dim Service As New ServiceReference2.Service1Client
+                    Service = New ServiceReference2.Service1Client
 
                     If GlobalState.PendingAnswer = "" Then Return '安全性问题，避免未注册的用户尝试获取服务器数据
                     Me.Invoke(zhuantai, "正在载入该套题您以往的答题情况")
@@ -165,6 +166,8 @@ Public Class Form8
 
         Catch ex As Exception
             Me.Invoke(zhuantai, "数据服务器有点累，但不影响您做题使用")
+        Finally
+            If Service IsNot Nothing Then Service.Abort()
         End Try
     End Sub
 
@@ -219,10 +222,10 @@ Public Class Form8
 
                 key = Now.Day & Trim(GlobalState.ExamCode) & Now.Month
                 lv = Cryptography2.XorTextHelper.XorStrings(lv, key)
-                GlobalState.DefaultPin = Cryptography2.XorTextHelper.XorStrings(GlobalState.DefaultPin, key)
+                Dim pin As String = Cryptography2.XorTextHelper.XorStrings(GlobalState.DefaultPin, key)
                 m = 11111
                 Dim b As New ServiceReference3.Service1Client()
-                m = b.newtuichu(GlobalState.ExamCode, lv, 随机码, GlobalState.DefaultPin)
+                m = b.newtuichu(GlobalState.ExamCode, lv, 随机码, pin)
                 b.Abort()
 
                 If m = 0 Then MsgBox("未能成功退出，请务必用本电脑再登陆并正常退出一次，否则可能导致不能登陆") : e.Cancel = True
@@ -321,7 +324,8 @@ Public Class Form8
             t.Start()
 
         Catch ex As Exception
-
+            ystik = False
+            Label1.Text = "获取题目失败，" & ex.Message
         End Try
 
     End Sub
