@@ -48,8 +48,8 @@ Module GlobalState
             Exit Sub
         End If
         Dim kkk As New 学业水平考试模拟.shouye
+        AddHandler kkk.FormClosed, Sub(s, e) mObj.ReleaseMutex()
         kkk.Show()
-        mObj.ReleaseMutex()
 
     End Sub
 
