@@ -38,7 +38,7 @@ Public Class 屏幕
     Private Sub 屏幕_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Session.GlobalState.ScreenWindow = Me
         Label1.Left = (Me.Width - Label1.Width) / 2
-        Label2.Left = (Me.Width - Label1.Width) / 2
+        Label2.Left = (Me.Width - Label2.Width) / 2
 
         Select Case 类别
             Case 1
