@@ -118,7 +118,7 @@ Partial Public Class falsh
 
     '打开属性
     Private Sub HandleOpenFileClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles 打开OToolStripMenuItem.Click
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         ' The path is set before checking, so rows tied to this file can match.
         _currentFilePath = OpenFileDialog1.FileName
         heduidaan("按键1")
