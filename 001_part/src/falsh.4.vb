@@ -1,6 +1,7 @@
 Imports System.IO
 Partial Public Class falsh
     Inherits System.Windows.Forms.Form
+    Private _pictureDragCursor As Cursor
 
     Public Sub LoadOperationPage()
         Dim ss As Image
@@ -39,7 +40,7 @@ Partial Public Class falsh
         Dim filew As New System.IO.FileStream(filepath, IO.FileMode.Open, IO.FileAccess.Read)
         Dim datasize As Integer = filew.Length - 1
         Dim docdata(datasize) As Byte
-        filew.Read(docdata, 0, filew.Length - 1)
+        filew.Read(docdata, 0, docdata.Length)
         filew.Close()
         filew = Nothing
 
@@ -53,7 +54,9 @@ Partial Public Class falsh
         ' Bitmap.FromStream needs the stream to stay open for the life of the image, so ms must
         ' not be disposed while PictureBox1 shows it.
         ss = Bitmap.FromStream(ms)
+        Dim oldImage As Image = Cryptography2.XorTextHelper.Splash.PictureBox1.Image
         Cryptography2.XorTextHelper.Splash.PictureBox1.Image = ss
+        If oldImage IsNot Nothing Then oldImage.Dispose()
 
 
         yincangkongjian()
@@ -99,7 +102,7 @@ Partial Public Class falsh
                         Directory.CreateDirectory("C:\ks") '创建目录
                     End If
                     If Not File.Exists(_answerGrid(0, ii)) Then '判断文件是否存在
-                        File.Create(_answerGrid(0, ii)) '创建文件
+                        File.Create(_answerGrid(0, ii)).Close() '创建文件
                     End If
                 End If
                 If _answerGrid(2, ii) = "按键22" Then
@@ -107,7 +110,7 @@ Partial Public Class falsh
                         Directory.CreateDirectory("C:\ks") '创建目录
                     End If
                     If Not File.Exists("c:\ks\music.mp3") Then '判断文件是否存在
-                        File.Create("c:\ks\music.mp3") '创建文件
+                        File.Create("c:\ks\music.mp3").Close() '创建文件
                     End If
                 End If
 
@@ -118,7 +121,7 @@ Partial Public Class falsh
                         Directory.CreateDirectory("C:\ks") '创建目录
                     End If
                     If Not File.Exists("c:\ks\骏马.gif") Then '判断文件是否存在
-                        File.Create("c:\ks\骏马.gif") '创建文件
+                        File.Create("c:\ks\骏马.gif").Close() '创建文件
                     End If
                 End If
 
@@ -183,7 +186,7 @@ Partial Public Class falsh
 
     Private Sub ApplyTextFont(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox3.TextChanged
         ' Val of empty or non-numeric text is 0, and a Font of size 0 throws ArgumentException.
-        TextBox1.Font = New Font(TextBox1.Font.FontFamily, Val(TextBox3.Text))
+        If Val(TextBox3.Text) > 0 Then TextBox1.Font = New Font(TextBox1.Font.FontFamily, Val(TextBox3.Text))
         ' The width is roughly (characters + 3) × font size, so 5 characters at 12 give 96.
         TextBox1.Width = (Len(TextBox1.Text) + 3) * TextBox1.Font.Size
         ' The recorded input is the text and the size joined by "/", e.g. "Hello/24".
@@ -206,6 +209,7 @@ Partial Public Class falsh
     End Sub
  
     Private Sub GoToNextQuestion(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 下一题ToolStripMenuItem.Click
+        If QuestionNumber + 1 >= Session.GlobalState.ExamDataSet.Tables("操作").Rows.Count Then Exit Sub
         QuestionNumber = QuestionNumber + 1
         ' A new question always starts at its first image step, 顺序号 0.
         ImageCount = 0
@@ -213,6 +217,7 @@ Partial Public Class falsh
     End Sub
 
     Private Sub GoToPreviousQuestion(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 上一题ToolStripMenuItem.Click
+        If QuestionNumber <= 0 Then Exit Sub
         QuestionNumber = QuestionNumber - 1
         ImageCount = 0
         LoadOperationPage()
@@ -238,7 +243,8 @@ Partial Public Class falsh
         _lastMouseLocation.Y = PictureBox2.Top '赋值坐标
 
         _isDirty = True '在赋值完坐标之后，将_isDirty定义为真。
-        PictureBox2.Cursor = New Cursor(My.Resources.ImageOne.GetHicon) '定义鼠标为手型
+        If _pictureDragCursor Is Nothing Then _pictureDragCursor = New Cursor(My.Resources.ImageOne.GetHicon)
+        PictureBox2.Cursor = _pictureDragCursor '定义鼠标为手型
     End Sub
 
     Private Sub OnDragMovePicture(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox2.MouseMove
