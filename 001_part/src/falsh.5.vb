@@ -51,9 +51,8 @@ Partial Public Class falsh
         QuestionNumber = QuestionNumber + 1 : ImageCount = 0 : LoadOperationPage()
     End Sub
     Private Sub EV6BY6UDEP(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打开OToolStripMenuItem2.Click
-        ' The dialog result is not checked. On cancel, FileName keeps its previous value, and that
-        ' value is still recorded under 按键8.
-        OpenFileDialog1.ShowDialog()
+        ' The dialog result is checked. On cancel, nothing is stored or recorded under 按键8.
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         Me._currentFilePath = OpenFileDialog1.FileName
         heduidaan("按键8")
     End Sub
@@ -107,7 +106,7 @@ Partial Public Class falsh
         ' with the mp3 filter.
         OpenFileDialog1.InitialDirectory = ("c:\ks")
         OpenFileDialog1.Filter = ("声音文件|*.mp3|mp3音频文件（*.mp3）|*.mp3")
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         Me._currentFilePath = OpenFileDialog1.FileName
         heduidaan("按键22")
     End Sub
