@@ -46,8 +46,9 @@ Public Class jiexi
             If IO.File.Exists(GlobalState.AppDirectory + "\mht\" & BankNumber & "-" & timu & ".mht") = False Then
                 IO.File.Create(GlobalState.AppDirectory + "\mht\" & BankNumber & "-" & timu & ".mht").Close()
             End If
-            Dim Client2 As WebClient = New WebClient
-            Client2.DownloadFile("http://updates.example/mht/" & BankNumber & "-" & timu & ".mht", GlobalState.AppDirectory & "\mht\" & BankNumber & "-" & timu & ".mht")
+            Using Client2 As WebClient = New WebClient
+                Client2.DownloadFile("http://updates.example/mht/" & BankNumber & "-" & timu & ".mht", GlobalState.AppDirectory & "\mht\" & BankNumber & "-" & timu & ".mht")
+            End Using
 
             If IO.File.Exists(GlobalState.AppDirectory + "\mht\" & BankNumber & "-" & timu & ".htm") = False Then
                 IO.File.Create(GlobalState.AppDirectory + "\mht\" & BankNumber & "-" & timu & ".htm").Close()
