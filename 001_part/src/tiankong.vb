@@ -79,7 +79,7 @@ Public Class tiankong
             Else    '第二小题含有图表
                 Label3.Top = PictureBox2.Top - Label3.Height - 20
                 Panel1.AutoSize = False
-                Panel1.Height = Label3.Top - Label2.Top - 20
+                Panel1.Height = Label3.Top - Panel1.Top - 20
             End If
         End If
 
@@ -169,7 +169,7 @@ Public Class tiankong
             End If
             ' A blank that starts within about 20 narrow characters of the right edge is moved to
             ' a new line.
-            If kongge = True And leijitc = 0 And leijiz > (Label3.Width * 100 - zimuzu * 20) Then Label3.Text = Label3.Text & vbCrLf
+            If kongge = True And leijitc = 0 And leijiz > (Label3.Width * 100 - zimuzu * 20) Then Label3.Text = Label3.Text & vbCrLf : leijiz = 0
             ' A blank gets its box only when a non-"_" character follows it.
             If kongge = True And lishi <> "_" Then    '放空格
                 Select Case zuzhong
@@ -259,7 +259,7 @@ Public Class tiankong
             yuanziliu = Session.GlobalState.AppDirectory & "\pz\" & Session.GlobalState.ExamDataSet.Tables("分析").Rows(tihao).Item("id") & "0.wbf"
             mStream = New FileStream(yuanziliu, FileMode.Open, FileAccess.Read)  '读流
             Dim bytImageData(mStream.Length - 1) As Byte
-            mStream.Read(bytImageData, 0, mStream.Length - 1)   '读文件到数组
+            mStream.Read(bytImageData, 0, mStream.Length)   '读文件到数组
             PictureBox1.Image = Nothing
             mStream.Close() : mStream = Nothing
 
@@ -287,7 +287,7 @@ Public Class tiankong
 
             mStream = New FileStream(yuanziliu, FileMode.Open, FileAccess.Read)  '读流
             Dim bytImageData(mStream.Length - 1) As Byte
-            mStream.Read(bytImageData, 0, mStream.Length - 1)   '读文件到数组
+            mStream.Read(bytImageData, 0, mStream.Length)   '读文件到数组
             PictureBox2.Image = Nothing
             mStream.Close() : mStream = Nothing
 
