@@ -262,10 +262,10 @@ Public Class shouye
                 Dim 学号 As String = Trim(Session.GlobalState.SessionId)
                 Dim xinxi As String = Now.Day & Trim(Session.GlobalState.ExamCode) & Now.Month
                 学号 = Cryptography2.XorTextHelper.XorStrings(学号, xinxi)
-                Session.GlobalState.DefaultPin = Cryptography2.XorTextHelper.XorStrings(Session.GlobalState.DefaultPin, xinxi)
+                Dim pin As String = Cryptography2.XorTextHelper.XorStrings(Session.GlobalState.DefaultPin, xinxi)
                 Dim 錐錐码 As Integer = 11111
                 Dim Rz As New ServiceReference3.Service1Client
-                Dim 结果 As Integer = Rz.newtuichu(Session.GlobalState.ExamCode, 学号, 发送的錐錐码, Session.GlobalState.DefaultPin)
+                Dim 结果 As Integer = Rz.newtuichu(Session.GlobalState.ExamCode, 学号, 发送的錐錐码, pin)
                 Rz.Abort()
                 If 结果 = 0 Then
                     MsgBox("未能成功退出，请务必用本电脑再登陆并正常退出一次，否则可能导致不能登陆")
@@ -287,10 +287,10 @@ Public Class shouye
             Dim 学号 As String = Trim(Session.GlobalState.SessionId)
             Dim xinxi As String = Now.Day & Trim(Session.GlobalState.ExamCode) & Now.Month
             学号 = Cryptography2.XorTextHelper.XorStrings(学号, xinxi)
-            Session.GlobalState.DefaultPin = Cryptography2.XorTextHelper.XorStrings(Session.GlobalState.DefaultPin, xinxi)
+            Dim pin As String = Cryptography2.XorTextHelper.XorStrings(Session.GlobalState.DefaultPin, xinxi)
             Dim 錐錐码 As Integer = 11111
             Dim Rz As New ServiceReference3.Service1Client
-            Dim 结果 As Integer = Rz.newtuichu(Session.GlobalState.ExamCode, 学号, 发送的錐錐码, Session.GlobalState.DefaultPin)
+            Dim 结果 As Integer = Rz.newtuichu(Session.GlobalState.ExamCode, 学号, 发送的錐錐码, pin)
             Rz.Abort()
             If 结果 = 0 Then
                 MsgBox("未能成功退出，请务必用本电脑再登陆并正常退出一次，否则可能导致不能登陆")
