@@ -161,7 +161,7 @@ Partial Public Class falsh
         If _isLoaded = False Then
             SaveFileDialog1.InitialDirectory = "c:\ks"
             SaveFileDialog1.Filter = "flash8 文档(*.fla) |*.fla"
-            SaveFileDialog1.ShowDialog()
+            If SaveFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
             _currentFilePath = SaveFileDialog1.FileName
 
         End If
@@ -171,7 +171,7 @@ Partial Public Class falsh
     Private Sub SaveFlashAndReload(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 另存为AToolStripMenuItem.Click
         SaveFileDialog1.InitialDirectory = "c:\ks"
         SaveFileDialog1.Filter = "flash8 文档(*.fla) |*.fla"
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         _currentFilePath = SaveFileDialog1.FileName
         heduidaan("按键3")
         ' heduidaan must run before the reload, because LoadOperationPage resets _currentFilePath
@@ -278,7 +278,7 @@ Partial Public Class falsh
 
     Private Sub OnImportLibraryClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 导入到库ToolStripMenuItem.Click
         OpenFileDialog1.Title = "导入到库"
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         _currentFilePath = OpenFileDialog1.FileName
         heduidaan("按键8")
     End Sub
@@ -289,7 +289,7 @@ Partial Public Class falsh
     End Sub
 
     Private Sub OnOpenFileKey1Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打开OToolStripMenuItem1.Click
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         _currentFilePath = OpenFileDialog1.FileName
         heduidaan("按键1")
         _isLoaded = True
@@ -332,7 +332,7 @@ Partial Public Class falsh
     Private Sub SavePhotoshopAndReload(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 存储SToolStripMenuItem.Click
         SaveFileDialog1.InitialDirectory = "c:\ks"
         SaveFileDialog1.Filter = "photoshop（*.psd;*.pdd）|*.psd|Jpeg（*.jpg;*.jpeg;*.jpe）|*.jpg|BMP（*.bmp;*.rle）|*.bmp"
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         _currentFilePath = SaveFileDialog1.FileName
         heduidaan("按键3")
         LoadOperationPage()
@@ -341,7 +341,7 @@ Partial Public Class falsh
     Private Sub SaveImageAndReload(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 存储为VToolStripMenuItem.Click
         SaveFileDialog1.InitialDirectory = "c:\ks"
         SaveFileDialog1.Filter = "photoshop（*.psd;*.pdd）|*.psd|Jpeg（*.jpg;*.jpeg;*.jpe）|*.jpg|BMP（*.bmp;*.rle）|*.bmp"
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         _currentFilePath = SaveFileDialog1.FileName
         heduidaan("按键3")
         LoadOperationPage()
