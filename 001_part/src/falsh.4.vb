@@ -365,12 +365,14 @@ Partial Public Class falsh
     End Sub
 
     Private Sub StepBackQuestion(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 上一题ToolStripMenuItem1.Click
+        If QuestionNumber <= 0 Then Exit Sub
         QuestionNumber = QuestionNumber - 1
         ImageCount = 0
         LoadOperationPage()
     End Sub
 
     Private Sub StepForwardQuestion(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 下一题ToolStripMenuItem1.Click
+        If QuestionNumber + 1 >= Session.GlobalState.ExamDataSet.Tables("操作").Rows.Count Then Exit Sub
         QuestionNumber = QuestionNumber + 1
         ImageCount = 0
         LoadOperationPage()

@@ -45,9 +45,11 @@ Partial Public Class falsh
     Private Sub MoveToPreviousQuestion(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 上一题ToolStripMenuItem2.Click
         ' ImageCount is reset before LoadOperationPage runs, so the new page starts from a zero
         ' count.
+        If QuestionNumber <= 0 Then Exit Sub
         QuestionNumber = QuestionNumber - 1 : ImageCount = 0 : LoadOperationPage()
     End Sub
     Private Sub MoveToNextQuestion(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 下一题ToolStripMenuItem2.Click
+        If QuestionNumber + 1 >= Session.GlobalState.ExamDataSet.Tables("操作").Rows.Count Then Exit Sub
         QuestionNumber = QuestionNumber + 1 : ImageCount = 0 : LoadOperationPage()
     End Sub
     Private Sub EV6BY6UDEP(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打开OToolStripMenuItem2.Click
