@@ -10,6 +10,7 @@ Public Class LabTests
         Dim screen = ExamClient.OpenForm(Of 学业水平考试模拟.屏幕)()
         ' The lab server's answer to the heartbeat may come in the same read as the message.
         Assert.StartsWith("hello", screen.Label1.Text)
+        Assert.InRange(screen.Label2.Left, 0, screen.Width - screen.Label2.Width)
         Assert.True(ExamClient.WaitFor(Function() Not screen.Visible, 15))
     End Sub
 

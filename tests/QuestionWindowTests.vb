@@ -22,11 +22,14 @@ Public Class QuestionWindowTests
         Assert.Equal("Macromedia Flash Professional 8", sim.Text)
         Assert.True(sim.MenuStrip1.Visible)
         Assert.Same(sim.ContextMenuStrip1, sim.Label1.ContextMenuStrip)
+        sim.上一题ToolStripMenuItem.PerformClick()
         sim.水彩ToolStripMenuItem.PerformClick()
         Assert.Equal(0, sim.ImageCount)
         sim.插入关键帧ToolStripMenuItem.PerformClick()
         Assert.Equal(1, sim.ImageCount)
         Assert.Equal(3, GlobalState.AnswerGrid(3, 3))
+        sim.TextBox3.Text = "12"
+        sim.TextBox3.Text = ""
         sim.Close()
         Assert.True(sim.Visible)
 

@@ -33,6 +33,8 @@ Public Class ResultTests
         Assert.Equal({False, True, "回到我的成绩"}, {result.GroupBox1.Visible, result.GroupBox2.Visible, others.Text})
         others.PerformClick()
         Assert.True(result.GroupBox1.Visible)
+        result.Close()
+        Assert.DoesNotContain(ExamClient.Messages, Function(m) m.Contains("还没有全部上传"))
     End Sub
 
 End Class
