@@ -52,7 +52,7 @@ Partial Public Class falsh
         If QuestionNumber + 1 >= Session.GlobalState.ExamDataSet.Tables("操作").Rows.Count Then Exit Sub
         QuestionNumber = QuestionNumber + 1 : ImageCount = 0 : LoadOperationPage()
     End Sub
-    Private Sub EV6BY6UDEP(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打开OToolStripMenuItem2.Click
+    Private Sub OnOpenFileKey8Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打开OToolStripMenuItem2.Click
         ' The dialog result is checked. On cancel, nothing is stored or recorded under 按键8.
         If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         Me._currentFilePath = OpenFileDialog1.FileName
