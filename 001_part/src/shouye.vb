@@ -263,7 +263,6 @@ Public Class shouye
                 Dim xinxi As String = Now.Day & Trim(Session.GlobalState.ExamCode) & Now.Month
                 学号 = Cryptography2.XorTextHelper.XorStrings(学号, xinxi)
                 Dim pin As String = Cryptography2.XorTextHelper.XorStrings(Session.GlobalState.DefaultPin, xinxi)
-                Dim 錐錐码 As Integer = 11111
                 Dim Rz As New ServiceReference3.Service1Client
                 Dim 结果 As Integer = Rz.newtuichu(Session.GlobalState.ExamCode, 学号, 发送的錐錐码, pin)
                 Rz.Abort()
@@ -288,7 +287,6 @@ Public Class shouye
             Dim xinxi As String = Now.Day & Trim(Session.GlobalState.ExamCode) & Now.Month
             学号 = Cryptography2.XorTextHelper.XorStrings(学号, xinxi)
             Dim pin As String = Cryptography2.XorTextHelper.XorStrings(Session.GlobalState.DefaultPin, xinxi)
-            Dim 錐錐码 As Integer = 11111
             Dim Rz As New ServiceReference3.Service1Client
             Dim 结果 As Integer = Rz.newtuichu(Session.GlobalState.ExamCode, 学号, 发送的錐錐码, pin)
             Rz.Abort()
