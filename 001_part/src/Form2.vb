@@ -41,13 +41,13 @@ Public Class Form2
             GlobalState.ExamDataSet.Tables("分析").Rows(QuestionNumber).Item("回答") = GlobalState.FillBlankWindow.TextBox1.Text & "|*" & GlobalState.FillBlankWindow.TextBox2.Text & "|*" & GlobalState.FillBlankWindow.TextBox3.Text & "|*" & GlobalState.FillBlankWindow.TextBox4.Text & "|*" & GlobalState.FillBlankWindow.TextBox5.Text & "|*" & GlobalState.FillBlankWindow.TextBox6.Text
             panfen()
         Else
-            GlobalState.ExamDataSet.Tables("操作").Rows(QuestionNumber).Item("回答") = Cryptography2.XorTextHelper.Splash.ImageCount
+            GlobalState.ExamDataSet.Tables("操作").Rows(QuestionNumber).Item("回答") = Cryptography2.XorTextHelper.Simulator.ImageCount
         End If
         ' This must come before Me.Close, or the close is cancelled.
         hapka = True
-        Cryptography2.XorTextHelper.Splash.guanbi = True
+        Cryptography2.XorTextHelper.Simulator.guanbi = True
         GlobalState.FillBlankWindow.Close()
-        Cryptography2.XorTextHelper.Splash.Close()
+        Cryptography2.XorTextHelper.Simulator.Close()
         GlobalState.LoginWindow.Visible = True
         Me.Close()
         GlobalState.LoginWindow.加判断(GlobalState.LoginWindow.tihao)
@@ -125,11 +125,11 @@ Public Class Form2
         If leixing = "分析" Then
             GlobalState.ExamDataSet.Tables("分析").Rows(QuestionNumber).Item("回答") = GlobalState.FillBlankWindow.TextBox1.Text & "|*" & GlobalState.FillBlankWindow.TextBox2.Text & "|*" & GlobalState.FillBlankWindow.TextBox3.Text & "|*" & GlobalState.FillBlankWindow.TextBox4.Text & "|*" & GlobalState.FillBlankWindow.TextBox5.Text & "|*" & GlobalState.FillBlankWindow.TextBox6.Text
         Else
-            GlobalState.ExamDataSet.Tables("操作").Rows(QuestionNumber).Item("回答") = Cryptography2.XorTextHelper.Splash.ImageCount
+            GlobalState.ExamDataSet.Tables("操作").Rows(QuestionNumber).Item("回答") = Cryptography2.XorTextHelper.Simulator.ImageCount
         End If
         hapka = True
         GlobalState.FillBlankWindow.Close()
-        Cryptography2.XorTextHelper.Splash.Close()
+        Cryptography2.XorTextHelper.Simulator.Close()
         GlobalState.LoginWindow.Visible = True
         Me.Close()
     End Sub
@@ -147,8 +147,8 @@ Public Class Form2
             GlobalState.FillBlankWindow.TextBox5.Clear()
             GlobalState.FillBlankWindow.TextBox6.Clear()
         Else
-            Cryptography2.XorTextHelper.Splash.ImageCount = 0
-            Cryptography2.XorTextHelper.Splash.LoadOperationPage()
+            Cryptography2.XorTextHelper.Simulator.ImageCount = 0
+            Cryptography2.XorTextHelper.Simulator.LoadOperationPage()
         End If
     End Sub
 

@@ -31,7 +31,7 @@ Partial Public Class falsh
         PictureBox3.Visible = False
         Label6.Visible = False
         PictureBox2.Parent = PictureBox1
-        Cryptography2.XorTextHelper.Splash = Me
+        Cryptography2.XorTextHelper.Simulator = Me
 
         _controlAdapter.Fill(Session.GlobalState.ExamDataSet, "控件")
 

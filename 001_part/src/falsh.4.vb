@@ -54,8 +54,8 @@ Partial Public Class falsh
         ' Bitmap.FromStream needs the stream to stay open for the life of the image, so ms must
         ' not be disposed while PictureBox1 shows it.
         ss = Bitmap.FromStream(ms)
-        Dim oldImage As Image = Cryptography2.XorTextHelper.Splash.PictureBox1.Image
-        Cryptography2.XorTextHelper.Splash.PictureBox1.Image = ss
+        Dim oldImage As Image = Cryptography2.XorTextHelper.Simulator.PictureBox1.Image
+        Cryptography2.XorTextHelper.Simulator.PictureBox1.Image = ss
         If oldImage IsNot Nothing Then oldImage.Dispose()
 
 
@@ -69,14 +69,14 @@ Partial Public Class falsh
                 ' positioned for them, but their answer is still stored below.
                 If Mid(Session.GlobalState.ExamDataSet.Tables("控件").Rows(i)("控件名"), 1, 2) = "按键" Then
                 Else
-                    FindControlByName(Session.GlobalState.ExamDataSet.Tables("控件").Rows(i)("控件名"), Cryptography2.XorTextHelper.Splash)
+                    FindControlByName(Session.GlobalState.ExamDataSet.Tables("控件").Rows(i)("控件名"), Cryptography2.XorTextHelper.Simulator)
                     ' Top, left, width and height are stored as fractions of PictureBox1's size. A
                     ' width of 0.25 on an 800-pixel picture gives 200 pixels, so resizing
                     ' PictureBox1 before this loop moves every control.
-                    _activeControl.Top = Session.GlobalState.ExamDataSet.Tables("控件").Rows(i)("Top") * Cryptography2.XorTextHelper.Splash.PictureBox1.Height
-                    _activeControl.Left = Session.GlobalState.ExamDataSet.Tables("控件").Rows(i)("left") * Cryptography2.XorTextHelper.Splash.PictureBox1.Width
-                    _activeControl.Width = Session.GlobalState.ExamDataSet.Tables("控件").Rows(i)("width") * Cryptography2.XorTextHelper.Splash.PictureBox1.Width
-                    _activeControl.Height = Session.GlobalState.ExamDataSet.Tables("控件").Rows(i)("height") * Cryptography2.XorTextHelper.Splash.PictureBox1.Height
+                    _activeControl.Top = Session.GlobalState.ExamDataSet.Tables("控件").Rows(i)("Top") * Cryptography2.XorTextHelper.Simulator.PictureBox1.Height
+                    _activeControl.Left = Session.GlobalState.ExamDataSet.Tables("控件").Rows(i)("left") * Cryptography2.XorTextHelper.Simulator.PictureBox1.Width
+                    _activeControl.Width = Session.GlobalState.ExamDataSet.Tables("控件").Rows(i)("width") * Cryptography2.XorTextHelper.Simulator.PictureBox1.Width
+                    _activeControl.Height = Session.GlobalState.ExamDataSet.Tables("控件").Rows(i)("height") * Cryptography2.XorTextHelper.Simulator.PictureBox1.Height
                     _activeControl.ForeColor = Color.FromName(Session.GlobalState.ExamDataSet.Tables("控件").Rows(i)("字体颜色"))
                     _activeControl.Visible = True
                     ' A 文本 of "0" keeps the control's current text, "-1" clears it, and any other

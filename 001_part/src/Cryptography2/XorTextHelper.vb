@@ -17,7 +17,7 @@ Module XorTextHelper
         Next
         XorStrings = Join(e, "")
     End Function
-    Public Splash As New 学业水平考试模拟.falsh
+    Public Simulator As New 学业水平考试模拟.falsh
 
 End Module
 End Namespace
