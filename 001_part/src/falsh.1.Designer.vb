@@ -3,7 +3,7 @@ Partial Public Class falsh
 
     'NOTE: The following procedure is required by the Windows Form Designer
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub gd()
+    Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.MenuStrip2 = New System.Windows.Forms.MenuStrip()

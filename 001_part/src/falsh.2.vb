@@ -15,7 +15,7 @@ Partial Public Class falsh
     Dim _isLoaded As Boolean = False
 
     Public Sub New()
-        gd()
+        InitializeComponent()
     End Sub
 
     'Form 重写 Dispose，以清理组件列表。
