@@ -141,7 +141,7 @@ Partial Public Class falsh
         heduidaan("按键2")
     End Sub
 
-    Private Sub OnNoOpClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 测试窗口ToolStripMenuItem.Click
+    Private Sub 测试窗口ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 测试窗口ToolStripMenuItem.Click
 
     End Sub
 
@@ -180,7 +180,7 @@ Partial Public Class falsh
 
     End Sub
 
-    Private Sub OnBlankClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
+    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
 
     End Sub
 
@@ -227,12 +227,12 @@ Partial Public Class falsh
         heduidaan("按键6")
     End Sub
 
-    Private Sub OnPlaceholderClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 文件ToolStripMenuItem.Click
+    Private Sub 文件ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 文件ToolStripMenuItem.Click
 
 
     End Sub
 
-    Private Sub OnSpacerClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
+    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
 
     End Sub
 
@@ -267,7 +267,7 @@ Partial Public Class falsh
         PictureBox2.Cursor = Cursors.Default '返回鼠标形态
     End Sub
 
-    Private Sub OnIdleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 测试ToolStripMenuItem.Click
+    Private Sub 测试ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 测试ToolStripMenuItem.Click
 
     End Sub
 
@@ -437,7 +437,7 @@ Partial Public Class falsh
         heduidaan("按键14")
     End Sub
 
-    Private Sub OnTextBox56Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox5.TextChanged
+    Private Sub TextBox5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox5.TextChanged
         _currentFilePath = TextBox5.Text + TextBox6.Text
     End Sub
 

@@ -121,10 +121,10 @@ Partial Public Class falsh
     Private Sub OnToolbarItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles MenuStrip3.ItemClicked
 
     End Sub
-    Private Sub OnBlankEventOne(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新建NToolStripMenuItem3.Click
+    Private Sub 新建NToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新建NToolStripMenuItem3.Click
 
     End Sub
-    Private Sub OnBlankEventTwo(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 来自文件FToolStripMenuItem.Click
+    Private Sub 来自文件FToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 来自文件FToolStripMenuItem.Click
 
     End Sub
     Private Sub HidePromptAndMarkGrid(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label6.Click
