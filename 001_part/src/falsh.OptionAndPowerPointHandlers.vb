@@ -43,9 +43,9 @@ Partial Public Class falsh
         heduidaan("combobox5")
     End Sub
     Private Sub MoveToPreviousQuestion(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 上一题ToolStripMenuItem2.Click
+        If QuestionNumber <= 0 Then Exit Sub
         ' ImageCount is reset before LoadOperationPage runs, so the new page starts from a zero
         ' count.
-        If QuestionNumber <= 0 Then Exit Sub
         QuestionNumber = QuestionNumber - 1 : ImageCount = 0 : LoadOperationPage()
     End Sub
     Private Sub MoveToNextQuestion(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 下一题ToolStripMenuItem2.Click
