@@ -23,7 +23,11 @@ Public Class ResultTests
         Assert.Equal(80, saved.Points.Single().YValue)
 
         ExamClient.Main.GetType().GetField("载入类型", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(ExamClient.Main, 0)
-        ExamClient.Main.载入图表()
+        ' On a thread of its own, as Form8 loads it: under Mono a service call made on the window
+        ' thread can wait out its timeout for a reply posted back to that thread.
+        Dim load As New Threading.Thread(AddressOf ExamClient.Main.载入图表)
+        load.Start()
+        Assert.True(ExamClient.WaitFor(Function() Not load.IsAlive))
         Dim pie = ExamClient.Main.Chart1.Series("a")
         Assert.Equal(DataVisualization.Charting.SeriesChartType.Pie, pie.ChartType)
         Assert.Equal(1, pie.Points.Single(Function(p) p.Label = "测试套题").YValue)
