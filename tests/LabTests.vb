@@ -6,12 +6,19 @@ Public Class LabTests
         Assert.True(ExamClient.WaitFor(Function() ExamClient.Login.Label3.Text = "已连接上机房服务器"))
         Assert.Contains("9", ExamClient.Lab.Received)
         Assert.True(ExamClient.WaitFor(Function() ExamClient.Lab.Received.Any(Function(m) m.StartsWith("2")), 15))
+        ' The message window is modal on the window thread, so it is looked at from the message loop.
+        Dim screen As 学业水平考试模拟.屏幕 = Nothing
+        Dim onWindowThread As Boolean
+        ExamClient.WhenShown(GetType(学业水平考试模拟.屏幕)) = Sub(f)
+                                                                 screen = f
+                                                                 onWindowThread = Not f.InvokeRequired
+                                                             End Sub
         ExamClient.Lab.Send("7hello")
-        Dim screen = ExamClient.OpenForm(Of 学业水平考试模拟.屏幕)()
+        Assert.True(ExamClient.WaitFor(Function() screen IsNot Nothing AndAlso Not screen.Visible, 15))
+        Assert.True(onWindowThread)
         ' The lab server's answer to the heartbeat may come in the same read as the message.
         Assert.StartsWith("hello", screen.Label1.Text)
         Assert.InRange(screen.Label2.Left, 0, screen.Width - screen.Label2.Width)
-        Assert.True(ExamClient.WaitFor(Function() Not screen.Visible, 15))
     End Sub
 
     <Fact>

@@ -130,13 +130,13 @@ Public Class shouye
                             End If
                         Else
                             slianjie.Send(Encoding.Unicode.GetBytes("9"))
-                            Label3.Text = "已连接上机房服务器"
+                            Me.Invoke(New MethodInvoker(Sub() Label3.Text = "已连接上机房服务器"))
                         End If
                     Else
                         slianjie.Connect(终结点)
                         接收线程 = New Thread(AddressOf WaitData)
                         接收线程.Start()
-                        Timer1.Enabled = True
+                        Me.Invoke(New MethodInvoker(Sub() Timer1.Enabled = True))
                         If Session.GlobalState.LoginStatus = "已登陆" And Session.GlobalState.StudentName = "已授权" Then
                             If slianjie.connected Then
                                 slianjie.Send(Encoding.Unicode.GetBytes("1" & Session.GlobalState.ExamCode & "$R%" & TextBox2.Text & "$R%" & Session.GlobalState.UserPassword & "$R%" & 临时 & "$R%" & Session.GlobalState.UserToken & "$R%" & Session.GlobalState.UserName & "$R%" & 账号密码 & "$R%"))
@@ -144,17 +144,17 @@ Public Class shouye
                             End If
                         Else
                             slianjie.Send(Encoding.Unicode.GetBytes("9"))
-                            Label3.Text = "已连接上机房服务器"
+                            Me.Invoke(New MethodInvoker(Sub() Label3.Text = "已连接上机房服务器"))
                         End If
                         Exit Do
                     End If
 
                 Catch ex As Exception
-                    Label3.Text = "连接机房服务器失败"
+                    Me.Invoke(New MethodInvoker(Sub() Label3.Text = "连接机房服务器失败"))
                 End Try
             Loop
         Else
-            Label3.Text = "程序不允许连接机房服务器"
+            Me.Invoke(New MethodInvoker(Sub() Label3.Text = "程序不允许连接机房服务器"))
         End If
     End Sub
     Public Sub 机房链接2()
@@ -198,8 +198,10 @@ Public Class shouye
                 ElseIf str = "3" Then
                     Dim frm2 As New 屏幕
                     frm2.类别 = 2
+                    Me.Invoke(New MethodInvoker(Sub()
                     Timer1.Enabled = False
                     frm2.ShowDialog()
+                    End Sub))
                 ElseIf str = "4" Then
                     Dim 发来的信息 As String() = Split(Mid(收到的信息, 2, Len(收到的信息) - 1), "$R%")
                     接收到的錐錐码 = Trim(发来的信息(2))
@@ -236,15 +238,19 @@ Public Class shouye
                     Dim farm3 As New 屏幕
                     farm3.类别 = 3
                     farm3.留言 = Mid(收到的信息, 2, Len(收到的信息) - 1)
+                    Me.Invoke(New MethodInvoker(Sub()
                     Timer1.Enabled = False
                     farm3.ShowDialog()
+                    End Sub))
                 End If
             Loop
         Catch ex As Exception
             Dim frm2 As New 屏幕
             frm2.类别 = 1
+            Me.Invoke(New MethodInvoker(Sub()
             Timer1.Enabled = False
             frm2.ShowDialog()
+            End Sub))
         End Try
     End Sub
     Public Sub zaitu()
