@@ -47,7 +47,7 @@ Public Class jiexi
                 IO.File.Create(GlobalState.AppDirectory + "\mht\" & BankNumber & "-" & timu & ".mht").Close()
             End If
             Using Client2 As WebClient = New WebClient
-                Client2.DownloadFile("http://updates.example/mht/" & BankNumber & "-" & timu & ".mht", GlobalState.AppDirectory & "\mht\" & BankNumber & "-" & timu & ".mht")
+                Client2.DownloadFile("https://updates.example/mht/" & BankNumber & "-" & timu & ".mht", GlobalState.AppDirectory & "\mht\" & BankNumber & "-" & timu & ".mht")
             End Using
 
             If IO.File.Exists(GlobalState.AppDirectory + "\mht\" & BankNumber & "-" & timu & ".htm") = False Then
